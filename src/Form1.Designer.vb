@@ -1079,7 +1079,7 @@ Partial Class Form1
         Me.TextBox64.Name = "TextBox64"
         Me.TextBox64.Size = New System.Drawing.Size(59, 20)
         Me.TextBox64.TabIndex = 1
-        Me.TextBox64.Text = "0,6"
+        Me.TextBox64.Text = "0.6"
         '
         'Label23
         '

@@ -147,8 +147,6 @@ Public Class Form1
         Dim tnal As Double
         Dim tdeltalf As Double
         Dim pokr As Double
-        ' The default "0,6" in TextBox64 gives pokr = 0 through Val. The lined terms ef1 and ef2
-        ' then vanish.
         tnal = Val(TextBox67.Text)
         tdeltalf = Val(TextBox68.Text)
         pokr = Val(TextBox64.Text)
