@@ -127,13 +127,14 @@ Public Class Form1
         TextBox60.Text = rtr_koj_500
         TextBox61.Text = rtr_koj_2000
 
-        ' The box text is converted in both "/" and "+", because the other operand is numeric.
-        ' Defaults: 20 / 2410 ≈ 0.0083, and 10·log10 gives −20.81, so the lined values come out
-        ' about 20.81 dB higher.
-        alfa = TextBox41.Text / (TextBox41.Text + Sogr)
+        ' alfa is each frequency's room constant over itself plus Sogr, as omega in Button4. For
+        ' tb47 = 100: 100 / 2490 ≈ 0.040, and 10·log10 gives −13.96, so the lined value comes out
+        ' about 13.96 dB higher.
+        alfa = tb47 / (tb47 + Sogr)
         rtr_koj_500_oblic = rtr_koj_500 - (10 * Math.Log10(alfa))
         rtr_koj_500_oblic = Math.Round(rtr_koj_500_oblic, 2)
 
+        alfa = tb48 / (tb48 + Sogr)
         rtr_koj_2000_oblic = rtr_koj_2000 - (10 * Math.Log10(alfa))
         rtr_koj_2000_oblic = Math.Round(rtr_koj_2000_oblic, 2)
         TextBox58.Text = rtr_koj_500_oblic

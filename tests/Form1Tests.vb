@@ -82,8 +82,9 @@ Public Class Form1Tests
         Click("Button3")
         Assert.Equal(30.81, Number("TextBox60"))
         Assert.Equal(64.68, Number("TextBox61"))
-        Assert.Equal(51.62, Number("TextBox58"))
-        Assert.Equal(85.49, Number("TextBox59"))
+        ' The lined values take each frequency's room constant, 100 and 200, not the room width.
+        Assert.Equal(44.77, Number("TextBox58"))
+        Assert.Equal(75.8, Number("TextBox59"))
     End Sub
 
     <Fact>
