@@ -85,13 +85,13 @@ Public Class Form1
         ' This relies on tb45, tb46 and S left by Button1.
         lsum500 = 10 * Math.Log10(tb45)
         lsum2000 = 10 * Math.Log10(tb46)
-        ' The limits stay strings. The subtraction below converts them with current-culture
-        ' parsing, not Val, so non-numeric text throws InvalidCastException.
-        ldop500 = TextBox11.Text
-        ldop2000 = TextBox12.Text
-        ' The two box texts are converted and multiplied. With the defaults 3 and 4, logbi =
+        ' Val reads the limits as Button5 does, with a decimal comma taken as a point, so an empty
+        ' or non-numeric box gives 0.
+        ldop500 = Val(TextBox11.Text.Replace(",", "."))
+        ldop2000 = Val(TextBox12.Text.Replace(",", "."))
+        ' The two box texts are read and multiplied. With the defaults 3 and 4, logbi =
         ' 10·log10(12) ≈ 10.79.
-        logbi = 10 * Math.Log10(TextBox36.Text * TextBox33.Text)
+        logbi = 10 * Math.Log10(Val(TextBox36.Text.Replace(",", ".")) * Val(TextBox33.Text.Replace(",", ".")))
         logsi = 10 * Math.Log10(S)
         logm = 4.77
 
@@ -119,10 +119,10 @@ Public Class Form1
         ' ≈ 0.268.
         skobki = x / (6.28 * tb13 * tb12)
 
-        rtr_koj_500 = l500 + (10 * Math.Log10(skobki + psi_b500)) - TextBox11.Text + 5
+        rtr_koj_500 = l500 + (10 * Math.Log10(skobki + psi_b500)) - Val(TextBox11.Text.Replace(",", ".")) + 5
         rtr_koj_500 = Math.Round(rtr_koj_500, 2)
 
-        rtr_koj_2000 = l2000 + (10 * Math.Log10(skobki + psi_b2000)) - TextBox12.Text + 5
+        rtr_koj_2000 = l2000 + (10 * Math.Log10(skobki + psi_b2000)) - Val(TextBox12.Text.Replace(",", ".")) + 5
         rtr_koj_2000 = Math.Round(rtr_koj_2000, 2)
         TextBox60.Text = rtr_koj_500
         TextBox61.Text = rtr_koj_2000
@@ -216,9 +216,9 @@ Public Class Form1
         fextilvr = l2000 - ailistenvr + atetlrob
         TextBox83.Text = fextilvr
 
-        ' The test is strict, so a result equal to the limit is reported as failing. Here Val
-        ' reads the limit, so "61,5" counts as 61.
-        If fextilvl < Val(TextBox11.Text) Then
+        ' The test is strict, so a result equal to the limit is reported as failing. A decimal
+        ' comma in the limit is read as a point, so "61,5" counts as 61.5, as in Button2.
+        If fextilvl < Val(TextBox11.Text.Replace(",", ".")) Then
             TextBox77.Text = "Условие выполняется"
             TextBox77.BackColor = Color.Green
         Else
@@ -226,7 +226,7 @@ Public Class Form1
             TextBox77.BackColor = Color.Red
         End If
 
-        If fextilvr < Val(TextBox12.Text) Then
+        If fextilvr < Val(TextBox12.Text.Replace(",", ".")) Then
             TextBox84.Text = "Условие выполняется"
             TextBox84.BackColor = Color.Green
         Else
@@ -242,7 +242,7 @@ Public Class Form1
         rfdobllef = l500 - ailistendvl + atetllob
         TextBox78.Text = rfdobllef
 
-        If rfdobllef < Val(TextBox11.Text) Then
+        If rfdobllef < Val(TextBox11.Text.Replace(",", ".")) Then
             TextBox79.Text = "Условие выполняется"
             TextBox79.BackColor = Color.Green
         Else
@@ -253,7 +253,7 @@ Public Class Form1
         rfdobrlef = l2000 - ailistendvr + atetlrob
         TextBox85.Text = rfdobrlef
 
-        If rfdobrlef < Val(TextBox12.Text) Then
+        If rfdobrlef < Val(TextBox12.Text.Replace(",", ".")) Then
             TextBox86.Text = "Условие выполняется"
             TextBox86.BackColor = Color.Green
         Else

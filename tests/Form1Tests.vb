@@ -74,6 +74,11 @@ Public Class Form1Tests
         Click("Button2")
         Assert.Equal(40.9, Number("TextBox52"))
         Assert.Equal(75, Number("TextBox53"))
+
+        ' An empty limit reads as 0, as Val reads it in Button5, instead of throwing.
+        Find("TextBox11").Text = ""
+        Click("Button2")
+        Assert.Equal(101.9, Number("TextBox52"))
     End Sub
 
     <Fact>
@@ -85,6 +90,10 @@ Public Class Form1Tests
         ' The lined values take each frequency's room constant, 100 and 200, not the room width.
         Assert.Equal(44.77, Number("TextBox58"))
         Assert.Equal(75.8, Number("TextBox59"))
+
+        Find("TextBox12").Text = ""
+        Click("Button3")
+        Assert.Equal(109.68, Number("TextBox61"))
     End Sub
 
     <Fact>
