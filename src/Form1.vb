@@ -150,7 +150,7 @@ Public Class Form1
         Dim pokr As Double
         tnal = Val(TextBox67.Text)
         tdeltalf = Val(TextBox68.Text)
-        pokr = Val(TextBox64.Text)
+        pokr = Val(TextBox64.Text.Replace(",", "."))
 
         Dim d1, d2, omega1, omega2, ed1, ed2, ef1, ef2, alfaf1, alfaf2, dlf1, dlf2, fokvl, fokvr As Object
         d1 = tb47

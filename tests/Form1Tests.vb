@@ -102,6 +102,11 @@ Public Class Form1Tests
         Click("Button4")
         Assert.Equal(-36.31, Number("TextBox69"))
         Assert.Equal(-31.52, Number("TextBox70"))
+
+        ' A coverage typed with a decimal comma counts as the same share.
+        Find("TextBox64").Text = "0,6"
+        Click("Button4")
+        Assert.Equal(-36.31, Number("TextBox69"))
     End Sub
 
     <Fact>
