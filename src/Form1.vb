@@ -199,10 +199,10 @@ Public Class Form1
 
         TextBox73.Text = TextBox54.Text
         Dim ailistenvl = Val(TextBox73.Text)
-        Dim atetllob = Val(TextBox69.Text)
+        Dim atetllob = Val(TextBox69.Text.Replace(",", "."))
         TextBox80.Text = TextBox55.Text
         Dim ailistenvr = Val(TextBox80.Text)
-        Dim atetlrob = Val(TextBox70.Text)
+        Dim atetlrob = Val(TextBox70.Text.Replace(",", "."))
 
         TextBox74.Text = TextBox56.Text
         TextBox75.Text = TextBox69.Text

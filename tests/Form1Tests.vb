@@ -124,5 +124,16 @@ Public Class Form1Tests
             Assert.Equal("Условие выполняется", Find(verdict).Text)
             Assert.Equal(Drawing.Color.Green, Find(verdict).BackColor)
         Next
+
+        ' Where the culture writes a decimal comma, Button4's "-36,31" is still read whole:
+        ' 92.48 − 40 − 36.31.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ru-RU")
+        Try
+            Click("Button4", "Button5")
+            Assert.Equal(16.17, Number("TextBox76"), 2)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 End Class
