@@ -111,13 +111,13 @@ Public Class Form1
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Dim tb13, tb12 As Double
-        tb13 = Val(TextBox31.Text)
-        tb12 = Val(TextBox42.Text)
+        Dim tb31, tb42 As Double
+        tb31 = Val(TextBox31.Text)
+        tb42 = Val(TextBox42.Text)
 
         ' This uses x from Button1. With x = 4 and the defaults 1.7 and 1.4, skobki = 4 / 14.9464
         ' ≈ 0.268.
-        skobki = x / (6.28 * tb13 * tb12)
+        skobki = x / (6.28 * tb31 * tb42)
 
         rtr_koj_500 = l500 + (10 * Math.Log10(skobki + psi_b500)) - Val(TextBox11.Text.Replace(",", ".")) + 5
         rtr_koj_500 = Math.Round(rtr_koj_500, 2)
