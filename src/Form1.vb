@@ -152,7 +152,7 @@ Public Class Form1
         tdeltalf = Val(TextBox68.Text)
         pokr = Val(TextBox64.Text.Replace(",", "."))
 
-        Dim d1, d2, omega1, omega2, ed1, ed2, ef1, ef2, alfaf1, alfaf2, dlf1, dlf2, fokvl, fokvr As Object
+        Dim d1, d2, omega1, omega2, ed1, ed2, ef1, ef2, alfaf1, alfaf2, bf1, bf2 As Object
         d1 = tb47
         d2 = tb48
         ' d1 and d2 come from tb47 and tb48, so Button1 must have run.
@@ -166,29 +166,27 @@ Public Class Form1
         ef2 = tdeltalf * Sogr * pokr
         alfaf1 = (ed1 + ef1) / Sogr
         alfaf2 = (ed2 + ef2) / Sogr
-        dlf1 = ((ed1 + ef1) / (1 - alfaf1)) / 1000
-        dlf2 = ((ed2 + ef2) / (1 - alfaf2)) / 1000
-        fokvl = ((ed1 + ef1) / (1 - alfaf1)) / 1000
-        fokvr = ((ed2 + ef2) / (1 - alfaf2)) / 1000
+        bf1 = ((ed1 + ef1) / (1 - alfaf1)) / 1000
+        bf2 = ((ed2 + ef2) / (1 - alfaf2)) / 1000
 
-        Dim aoblidm1, aoblidm2, aislodm1, aislodm2 As Object
-        Dim tetldm1, tetldm2 As Double
+        Dim psi1, psi2, psif1, psif2 As Object
+        Dim dlob1, dlob2 As Double
 
-        aoblidm1 = 0.4971 * d1 ^ -0.377
-        aoblidm2 = 0.4971 * d2 ^ -0.377
+        psi1 = 0.4971 * d1 ^ -0.377
+        psi2 = 0.4971 * d2 ^ -0.377
 
-        aislodm1 = 0.4971 * fokvl ^ -0.377
-        aislodm2 = 0.4971 * fokvr ^ -0.377
+        psif1 = 0.4971 * bf1 ^ -0.377
+        psif2 = 0.4971 * bf2 ^ -0.377
 
-        ' The two 0.4971 factors cancel, so this reduces to 13.77·log10(fokvl/d1). For example,
-        ' fokvl = 2·d1 gives about 4.14 dB.
-        tetldm1 = 10 * Math.Log10(fokvl * aoblidm1 / (d1 * aislodm1))
-        tetldm2 = 10 * Math.Log10(fokvr * aoblidm2 / (d2 * aislodm2))
-        tetldm1 = Math.Round(tetldm1, 2)
-        tetldm2 = Math.Round(tetldm2, 2)
+        ' The two 0.4971 factors cancel, so this reduces to 13.77·log10(bf1/d1). For example,
+        ' bf1 = 2·d1 gives about 4.14 dB.
+        dlob1 = 10 * Math.Log10(bf1 * psi1 / (d1 * psif1))
+        dlob2 = 10 * Math.Log10(bf2 * psi2 / (d2 * psif2))
+        dlob1 = Math.Round(dlob1, 2)
+        dlob2 = Math.Round(dlob2, 2)
 
-        TextBox69.Text = tetldm1
-        TextBox70.Text = tetldm2
+        TextBox69.Text = dlob1
+        TextBox70.Text = dlob2
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
