@@ -196,27 +196,27 @@ Public Class Form1
         TextBox72.Text = TextBox12.Text
 
         TextBox73.Text = TextBox54.Text
-        Dim ailistenvl = Val(TextBox73.Text)
-        Dim atetllob = Val(TextBox69.Text.Replace(",", "."))
+        Dim wall500 = Val(TextBox73.Text)
+        Dim dlob500 = Val(TextBox69.Text.Replace(",", "."))
         TextBox80.Text = TextBox55.Text
-        Dim ailistenvr = Val(TextBox80.Text)
-        Dim atetlrob = Val(TextBox70.Text.Replace(",", "."))
+        Dim wall2000 = Val(TextBox80.Text)
+        Dim dlob2000 = Val(TextBox70.Text.Replace(",", "."))
 
         TextBox74.Text = TextBox56.Text
         TextBox75.Text = TextBox69.Text
         TextBox81.Text = TextBox57.Text
         TextBox82.Text = TextBox70.Text
 
-        Dim fextilvl, fextilvr, rfdobllef, rfdobrlef As Object
+        Dim lwall500, lwall2000, ldoor500, ldoor2000 As Object
         ' Resulting level = l500 − wall value + lining gain. Example: 90 − 40 + 5 = 55.
-        fextilvl = l500 - ailistenvl + atetllob
-        TextBox76.Text = fextilvl
-        fextilvr = l2000 - ailistenvr + atetlrob
-        TextBox83.Text = fextilvr
+        lwall500 = l500 - wall500 + dlob500
+        TextBox76.Text = lwall500
+        lwall2000 = l2000 - wall2000 + dlob2000
+        TextBox83.Text = lwall2000
 
         ' The test is strict, so a result equal to the limit is reported as failing. A decimal
         ' comma in the limit is read as a point, so "61,5" counts as 61.5, as in Button2.
-        If fextilvl < Val(TextBox11.Text.Replace(",", ".")) Then
+        If lwall500 < Val(TextBox11.Text.Replace(",", ".")) Then
             TextBox77.Text = "Условие выполняется"
             TextBox77.BackColor = Color.Green
         Else
@@ -224,7 +224,7 @@ Public Class Form1
             TextBox77.BackColor = Color.Red
         End If
 
-        If fextilvr < Val(TextBox12.Text.Replace(",", ".")) Then
+        If lwall2000 < Val(TextBox12.Text.Replace(",", ".")) Then
             TextBox84.Text = "Условие выполняется"
             TextBox84.BackColor = Color.Green
         Else
@@ -232,15 +232,15 @@ Public Class Form1
             TextBox84.BackColor = Color.Red
         End If
 
-        Dim ailistendvl = Val(TextBox56.Text)
-        Dim ailistendvr = Val(TextBox57.Text)
+        Dim door500 = Val(TextBox56.Text)
+        Dim door2000 = Val(TextBox57.Text)
 
         ' The door path repeats the wall test, with the door value from TextBox56 in place of the
         ' wall value.
-        rfdobllef = l500 - ailistendvl + atetllob
-        TextBox78.Text = rfdobllef
+        ldoor500 = l500 - door500 + dlob500
+        TextBox78.Text = ldoor500
 
-        If rfdobllef < Val(TextBox11.Text.Replace(",", ".")) Then
+        If ldoor500 < Val(TextBox11.Text.Replace(",", ".")) Then
             TextBox79.Text = "Условие выполняется"
             TextBox79.BackColor = Color.Green
         Else
@@ -248,10 +248,10 @@ Public Class Form1
             TextBox79.BackColor = Color.Red
         End If
 
-        rfdobrlef = l2000 - ailistendvr + atetlrob
-        TextBox85.Text = rfdobrlef
+        ldoor2000 = l2000 - door2000 + dlob2000
+        TextBox85.Text = ldoor2000
 
-        If rfdobrlef < Val(TextBox12.Text.Replace(",", ".")) Then
+        If ldoor2000 < Val(TextBox12.Text.Replace(",", ".")) Then
             TextBox86.Text = "Условие выполняется"
             TextBox86.BackColor = Color.Green
         Else
