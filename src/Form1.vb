@@ -145,11 +145,11 @@ Public Class Form1
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        Dim tnal As Double
-        Dim tdeltalf As Double
+        Dim tb67 As Double
+        Dim tb68 As Double
         Dim pokr As Double
-        tnal = Val(TextBox67.Text)
-        tdeltalf = Val(TextBox68.Text)
+        tb67 = Val(TextBox67.Text)
+        tb68 = Val(TextBox68.Text)
         pokr = Val(TextBox64.Text.Replace(",", "."))
 
         Dim d1, d2, omega1, omega2, ed1, ed2, ef1, ef2, alfaf1, alfaf2, bf1, bf2 As Object
@@ -162,8 +162,8 @@ Public Class Form1
         ' Their sum over Sogr is the average alfaf.
         ed1 = omega1 * (Sogr * (1 - pokr))
         ed2 = omega2 * (Sogr * (1 - pokr))
-        ef1 = tnal * Sogr * pokr
-        ef2 = tdeltalf * Sogr * pokr
+        ef1 = tb67 * Sogr * pokr
+        ef2 = tb68 * Sogr * pokr
         alfaf1 = (ed1 + ef1) / Sogr
         alfaf2 = (ed2 + ef2) / Sogr
         bf1 = ((ed1 + ef1) / (1 - alfaf1)) / 1000
